@@ -15,6 +15,8 @@ Public Class PersonalDataSet
     Inherits Global.System.Data.DataSet
     
     Private tablePersonal As PersonalDataTable
+
+    Private tableAddress As AddressDataTable
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -72,6 +74,12 @@ Public Class PersonalDataSet
     Public ReadOnly Property Personal() As PersonalDataTable
         Get
             Return Me.tablePersonal
+        End Get
+    End Property
+
+    Public ReadOnly Property Address() As AddressDataTable
+        Get
+            Return Me.tableAddress
         End Get
     End Property
     
@@ -178,6 +186,7 @@ Public Class PersonalDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tablePersonal = CType(MyBase.Tables("Personal"),PersonalDataTable)
+        Me.tableAddress = CType(MyBase.Tables("Address"),AddressDataTable)
         If (initTable = true) Then
             If (Not (Me.tablePersonal) Is Nothing) Then
                 Me.tablePersonal.InitVars
@@ -195,6 +204,8 @@ Public Class PersonalDataSet
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePersonal = New PersonalDataTable()
         MyBase.Tables.Add(Me.tablePersonal)
+        Me.tableAddress = New AddressDataTable()
+        MyBase.Tables.Add(Me.tableAddress)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -261,6 +272,23 @@ Public Class PersonalDataSet
         Return type
     End Function
     
+    '''<summary>
+    '''The Address table that AddressTableAdapter fills and saves: ID (the key), Shimei, Tel, Mail.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Public Class AddressDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            MyBase.New("Address")
+            Dim columnID As Global.System.Data.DataColumn = Me.Columns.Add("ID", GetType(String))
+            Me.Columns.Add("Shimei", GetType(String)).AllowDBNull = false
+            Me.Columns.Add("Tel", GetType(String))
+            Me.Columns.Add("Mail", GetType(String))
+            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+        End Sub
+    End Class
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

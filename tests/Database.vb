@@ -1,0 +1,12 @@
+Imports System.IO
+
+''' <summary>Points |DataDirectory| at a fresh copy of a part's shipped database.</summary>
+Public Module Database
+
+    Public Sub Fresh(fileName As String)
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, fileName), Path.Combine(folder, fileName))
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+    End Sub
+End Module
