@@ -23,7 +23,7 @@ Public Class TreeViewSampleTests
                        form.TreeView1.SelectedNode = form.TreeView1.Nodes(0)
                        shown = Ui.Answering(Sub() form.選択項目の配下に追加するSToolStripMenuItem.PerformClick(), "新宿")
                        Assert.Equal("東京の配下に追加する項目を入力してください。", shown.Single().Text)
-                       Ui.Answering(Sub() form.トップレベルに追加するTToolStripMenuItem.PerformClick(), New String() {Nothing})
+                       Ui.Answering(Sub() form.トップレベルに追加するTToolStripMenuItem.PerformClick(), New Object() {Nothing})
                        Assert.Equal(1, form.TreeView1.Nodes.Count)
                        Assert.Equal("新宿", form.TreeView1.Nodes(0).Nodes(0).Text)
                    End Using

@@ -31,36 +31,51 @@ Public Module Ui
 
     ''' <summary>
     ''' Runs action and answers each modal dialog it opens with the next reply: a message box's
-    ''' button text ("OK", "Yes", "No"), or the text an input box gets before OK (Nothing: Cancel).
-    ''' Dialogs past the replies are closed. Returns what each dialog showed, in order.
+    ''' button text ("OK", "Yes", "No"), the text an input box gets before OK (Nothing: Cancel), the
+    ''' text of another dialog's button (clicked after it has shown for half a second), or an
+    ''' Action(Of Form) that answers the dialog itself. Dialogs past the replies are closed.
+    ''' Returns what each dialog showed, in order.
     ''' </summary>
-    Public Function Answering(action As Action, ParamArray replies() As String) As List(Of Shown)
+    Public Function Answering(action As Action, ParamArray replies() As Object) As List(Of Shown)
         Dim shown As New List(Of Shown)
-        Dim pending As New Queue(Of String)(replies)
-        Dim answered As New HashSet(Of Form)
+        Dim pending As New Queue(Of Object)(replies)
+        Dim answers As New Dictionary(Of Form, Object)
+        Dim opened As New Dictionary(Of Form, DateTime)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f)).ToList()
-                    answered.Add(dialog)
-                    Dim reply As String = If(pending.Count > 0, pending.Dequeue(), Nothing)
+                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                    If Not answers.ContainsKey(dialog) Then
+                        answers(dialog) = If(pending.Count > 0, pending.Dequeue(), Nothing)
+                        opened(dialog) = DateTime.Now
+                        shown.Add(New Shown With {.Caption = dialog.Text})
+                    ElseIf opened(dialog) = DateTime.MinValue Then
+                        Continue For
+                    End If
+                    Dim reply = answers(dialog)
                     Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                     Dim input = dialog.Controls.OfType(Of TextBox).FirstOrDefault()
-                    If message IsNot Nothing Then
-                        shown.Add(New Shown With {.Caption = dialog.Text, .Text = CStr(message.GetValue(dialog))})
-                        Dim button = dialog.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = reply)
+                    If TypeOf reply Is Action(Of Form) Then
+                        opened(dialog) = DateTime.MinValue
+                        CType(reply, Action(Of Form))(dialog)
+                    ElseIf message IsNot Nothing Then
+                        opened(dialog) = DateTime.MinValue
+                        shown.Last().Text = CStr(message.GetValue(dialog))
+                        Dim button = dialog.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = CStr(reply))
                         If button IsNot Nothing Then button.PerformClick() Else dialog.Close()
                     ElseIf input IsNot Nothing Then
-                        shown.Add(New Shown With {.Caption = dialog.Text, .Text = dialog.Controls.OfType(Of Label).First().Text})
+                        opened(dialog) = DateTime.MinValue
+                        shown.Last().Text = dialog.Controls.OfType(Of Label).First().Text
                         If reply Is Nothing Then
                             dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
                         Else
-                            input.Text = reply
+                            input.Text = CStr(reply)
                             dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
                         End If
-                    Else
-                        shown.Add(New Shown With {.Caption = dialog.Text})
-                        dialog.DialogResult = If(reply = "OK", DialogResult.OK, DialogResult.Cancel)
+                    ElseIf DateTime.Now - opened(dialog) > TimeSpan.FromMilliseconds(500) Then
+                        opened(dialog) = DateTime.MinValue
+                        Dim button = Buttons(dialog).FirstOrDefault(Function(b) b.Text = CStr(reply))
+                        If button IsNot Nothing Then button.PerformClick() Else dialog.Close()
                     End If
                 Next
             End Sub
@@ -71,6 +86,11 @@ Public Module Ui
             timer.Dispose()
         End Try
         Return shown
+    End Function
+
+    ''' <summary>The buttons on a form, at any depth.</summary>
+    Public Function Buttons(parent As Control) As IEnumerable(Of Button)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) If(TypeOf c Is Button, {CType(c, Button)}, Buttons(c)))
     End Function
 
     ''' <summary>Raises a control's protected On... event method, as the user's input would.</summary>
