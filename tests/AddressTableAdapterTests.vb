@@ -13,7 +13,7 @@ Public Class AddressTableAdapterTests
     End Sub
 
     Private Function Rows() As String()
-        Return adapter.GetData().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+        Return Database.Lines(adapter.GetData())
     End Function
 
     <Fact>

@@ -38,19 +38,10 @@ Public Class ContextMenuStripSampleTests
         Ui.Run(Sub()
                    Using form As New Form1
                        form.Show()
-                       ' ASCII text: Mono's RichTextBox puts other characters on the clipboard's RTF wrongly.
-                       form.RichTextBox1.Text = "dog cat"
-                       form.RichTextBox1.Select(0, 3)
                        RightClick(form)
-                       form.ContextMenuStrip1.Items(1).PerformClick()
-                       Assert.Equal("dog", Clipboard.GetText())
-                       form.RichTextBox1.Select(4, 3)
-                       form.ContextMenuStrip1.Items(0).PerformClick()
-                       Assert.Equal("dog ", form.RichTextBox1.Text)
-                       Assert.Equal("cat", Clipboard.GetText())
-                       form.RichTextBox1.Select(0, 0)
-                       form.ContextMenuStrip1.Items(2).PerformClick()
-                       Assert.StartsWith("catdog ", form.RichTextBox1.Text)
+                       With form.ContextMenuStrip1
+                           Ui.CutCopyPaste(form.RichTextBox1, .Items(0), .Items(1), .Items(2))
+                       End With
                    End Using
                End Sub)
     End Sub

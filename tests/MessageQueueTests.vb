@@ -65,12 +65,8 @@ Public Class MessageQueueTests
                End Sub)
         ' Mono's MessageQueue.Exists keeps answering True for a queue this process made, so the
         ' server is asked.
-        Dim info As New ProcessStartInfo("rabbitmqctl", "-q list_queues name") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p = Process.Start(info)
-            Dim names = p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            p.WaitForExit()
-            Assert.DoesNotContain("private$\MyTwitter", names)
-            Assert.DoesNotContain("private$\MyTwitterResponse", names)
-        End Using
+        Dim names = Ui.Output("rabbitmqctl", "-q", "list_queues", "name").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.DoesNotContain("private$\MyTwitter", names)
+        Assert.DoesNotContain("private$\MyTwitterResponse", names)
     End Sub
 End Class

@@ -17,15 +17,6 @@ Public Class PrintDocumentSampleTests
         Return form
     End Function
 
-    Private Shared Function Run(command As String, ParamArray args() As String) As String
-        Dim info As New ProcessStartInfo(command, String.Join(" ", args)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p = Process.Start(info)
-            Dim output = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output
-        End Using
-    End Function
-
     <Fact>
     Public Sub PrintThenPreviewGiveTheSamePagesEachFromTheTop()
         ' Print first: after a preview, Mono's PrintPreviewControl leaves its own print controller
@@ -49,8 +40,8 @@ Public Class PrintDocumentSampleTests
         Loop
         Assert.NotNull(pdf)
         Threading.Thread.Sleep(1000)
-        Assert.Contains("Pages:           " & pages(1), Run("pdfinfo", pdf))
-        Dim text = Run("pdftotext", pdf, "-").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Contains("Pages:           " & pages(1), Ui.Output("pdfinfo", pdf))
+        Dim text = Ui.Output("pdftotext", pdf, "-").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal("Line 001", text.First().Trim())
         Assert.Contains("Line 300", text.Select(Function(t) t.Trim()))
         File.Delete(pdf)

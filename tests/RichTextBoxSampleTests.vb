@@ -54,16 +54,7 @@ Public Class RichTextBoxSampleTests
         Ui.Run(Sub()
                    Using form As New Form1
                        form.Show()
-                       form.RichTextBox1.Text = "dog cat"
-                       form.RichTextBox1.Select(0, 3)
-                       form.コピーCToolStripMenuItem.PerformClick()
-                       Assert.Equal("dog", Clipboard.GetText())
-                       form.RichTextBox1.Select(4, 3)
-                       form.切り取りTToolStripMenuItem.PerformClick()
-                       Assert.Equal("dog ", form.RichTextBox1.Text)
-                       form.RichTextBox1.Select(0, 0)
-                       form.貼り付けPToolStripMenuItem.PerformClick()
-                       Assert.StartsWith("catdog ", form.RichTextBox1.Text)
+                       Ui.CutCopyPaste(form.RichTextBox1, form.切り取りTToolStripMenuItem, form.コピーCToolStripMenuItem, form.貼り付けPToolStripMenuItem)
                    End Using
                End Sub)
     End Sub

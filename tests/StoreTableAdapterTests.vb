@@ -12,7 +12,7 @@ Public Class StoreTableAdapterTests
     End Sub
 
     Private Function Rows() As String()
-        Return adapter.GetData().Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+        Return Database.Lines(adapter.GetData())
     End Function
 
     <Fact>

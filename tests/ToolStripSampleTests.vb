@@ -39,16 +39,7 @@ Public Class ToolStripSampleTests
         Ui.Run(Sub()
                    Using form As New Form1
                        form.Show()
-                       form.RichTextBox1.Text = "dog cat"
-                       form.RichTextBox1.Select(0, 3)
-                       form.ToolStripButton2.PerformClick()
-                       Assert.Equal("dog", Clipboard.GetText())
-                       form.RichTextBox1.Select(4, 3)
-                       form.ToolStripButton1.PerformClick()
-                       Assert.Equal("dog ", form.RichTextBox1.Text)
-                       form.RichTextBox1.Select(0, 0)
-                       form.ToolStripButton3.PerformClick()
-                       Assert.StartsWith("catdog ", form.RichTextBox1.Text)
+                       Ui.CutCopyPaste(form.RichTextBox1, form.ToolStripButton1, form.ToolStripButton2, form.ToolStripButton3)
                    End Using
                End Sub)
     End Sub

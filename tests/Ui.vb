@@ -95,12 +95,37 @@ Public Module Ui
 
     ''' <summary>Raises a control's protected On... event method, as the user's input would.</summary>
     Public Sub Raise(target As Object, method As String, e As EventArgs)
-        Dim t = target.GetType()
-        Do Until t.GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly) IsNot Nothing
-            t = t.BaseType
-        Loop
-        t.GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly).Invoke(target, New Object() {e})
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
+
+    ''' <summary>
+    ''' Copies "dog", cuts "cat" and pastes it before "dog" in box, clicking the given items, and
+    ''' checks the clipboard and the text after each. ASCII text: Mono's RichTextBox puts other
+    ''' characters on the clipboard's RTF wrongly.
+    ''' </summary>
+    Public Sub CutCopyPaste(box As RichTextBox, cut As ToolStripItem, copy As ToolStripItem, paste As ToolStripItem)
+        box.Text = "dog cat"
+        box.Select(0, 3)
+        copy.PerformClick()
+        Xunit.Assert.Equal("dog", Clipboard.GetText())
+        box.Select(4, 3)
+        cut.PerformClick()
+        Xunit.Assert.Equal("dog ", box.Text)
+        Xunit.Assert.Equal("cat", Clipboard.GetText())
+        box.Select(0, 0)
+        paste.PerformClick()
+        Xunit.Assert.StartsWith("catdog ", box.Text)
+    End Sub
+
+    ''' <summary>Runs a command of this machine and returns what it printed.</summary>
+    Public Function Output(command As String, ParamArray args() As String) As String
+        Dim info As New ProcessStartInfo(command, String.Join(" ", args)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p = Process.Start(info)
+            Dim printed = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return printed
+        End Using
+    End Function
 
     ''' <summary>Lets the form handle what is queued (layout, posted events).</summary>
     Public Sub Pump(Optional milliseconds As Integer = 100)

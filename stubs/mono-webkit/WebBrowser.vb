@@ -158,7 +158,7 @@ Namespace Mono.WebKit
             Go(If(String.IsNullOrEmpty(page), "about:blank", page))
         End Sub
 
-        Public Sub Reload(option1 As ReloadOption) Implements INavigation.Reload
+        Public Sub Reload(reloadOption As ReloadOption) Implements INavigation.Reload
             If position >= 0 Then Open(history(position))
         End Sub
 
