@@ -34,6 +34,7 @@ Partial Class Form1
         '
         'MessageQueue1
         '
+        Me.MessageQueue1.MessageReadPropertyFilter.LookupId = True
         Me.MessageQueue1.SynchronizingObject = Me
         '
         'Label1
@@ -81,6 +82,7 @@ Partial Class Form1
         '
         'MessageQueue2
         '
+        Me.MessageQueue2.MessageReadPropertyFilter.LookupId = True
         Me.MessageQueue2.SynchronizingObject = Me
         '
         'Label3

@@ -32,6 +32,7 @@ Partial Class Form1
         '
         'MessageQueue1
         '
+        Me.MessageQueue1.MessageReadPropertyFilter.LookupId = True
         Me.MessageQueue1.SynchronizingObject = Me
         '
         'Button1
@@ -64,6 +65,7 @@ Partial Class Form1
         '
         'MessageQueue2
         '
+        Me.MessageQueue2.MessageReadPropertyFilter.LookupId = True
         Me.MessageQueue2.SynchronizingObject = Me
         '
         'Button3
