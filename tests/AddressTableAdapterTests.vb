@@ -57,6 +57,26 @@ Public Class AddressTableAdapterTests
     End Sub
 
     <Fact>
+    Public Sub ADataSetComesBackFromSerializationWithItsAddressRows()
+        Dim data As New PersonalDataSet()
+        data.Address.Rows.Add("1", "山田", "045-111", Nothing)
+        Dim xml As New Xml.Serialization.XmlSerializer(GetType(PersonalDataSet))
+        Dim text As New IO.StringWriter()
+        xml.Serialize(text, data)
+        Assert.Equal({"1|山田|045-111|"}, Database.Lines(CType(xml.Deserialize(New IO.StringReader(text.ToString())), PersonalDataSet).Address))
+        For Each remoting In {SerializationFormat.Xml, SerializationFormat.Binary}
+            data.RemotingFormat = remoting
+            Dim stream As New IO.MemoryStream()
+            Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            formatter.Serialize(stream, data)
+            stream.Position = 0
+            Dim copy = CType(formatter.Deserialize(stream), PersonalDataSet)
+            Assert.NotNull(copy.Personal)
+            Assert.Equal({"1|山田|045-111|"}, Database.Lines(copy.Address))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub InsertRefusesAMissingKeyOrNameAndASecondRowWithTheSameKey()
         Assert.Throws(Of ArgumentNullException)("p1", Function() adapter.Insert(Nothing, "山田", Nothing, Nothing))
         Assert.Throws(Of ArgumentNullException)("p2", Function() adapter.Insert("1", Nothing, Nothing, Nothing))

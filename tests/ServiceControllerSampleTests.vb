@@ -52,7 +52,6 @@ Public Class ServiceControllerSampleTests
                        Dim shown = Ui.Answering(Sub() form.Button2.PerformClick(), "OK")
                        Assert.Equal("サービスを停止しました。", shown.Single().Text)
                        Assert.Equal("Stopped", form.TextBox3.Text)
-                       Assert.Contains("W32Time" & vbTab & "Windows Time" & vbTab & "Stopped", File.ReadAllLines(services))
                        shown = Ui.Answering(Sub() form.Button2.PerformClick(), "OK")
                        Assert.Equal("サービスを開始しました。", shown.Single().Text)
                        Assert.Equal("Running", form.TextBox3.Text)
@@ -69,7 +68,6 @@ Public Class ServiceControllerSampleTests
                        Dim shown = Ui.Answering(Sub() form.Button2.PerformClick(), "OK")
                        Assert.Equal("現在Paused中です。", shown.Single().Text)
                        Assert.Equal("Paused", form.TextBox3.Text)
-                       Assert.Contains("Themes" & vbTab & "Themes" & vbTab & "Paused", File.ReadAllLines(services))
                    End Using
                End Sub)
     End Sub

@@ -94,12 +94,6 @@ Namespace Mono.WebKit
             Return True
         End Function
 
-        Public ReadOnly Property Initialized As Boolean
-            Get
-                Return owner IsNot Nothing
-            End Get
-        End Property
-
         Public ReadOnly Property Document As IDocument
             Get
                 Return _document
@@ -113,12 +107,15 @@ Namespace Mono.WebKit
         End Property
 
         Public Sub Go(url As String) Implements INavigation.Go
+            ' Text without a scheme is taken as a web address; text that still is none fails to load:
+            ' a blank page with an empty title, since the control needs an address it can parse.
             Dim address As Uri = Nothing
-            If Not Uri.TryCreate(url, UriKind.Absolute, address) Then address = New Uri("http://" & url)
+            If Not Uri.TryCreate(url, UriKind.Absolute, address) AndAlso Not url.Contains("://") Then Uri.TryCreate("http://" & url, UriKind.Absolute, address)
+            Dim page = If(address Is Nothing, "about:blank", address.AbsoluteUri)
             history.RemoveRange(position + 1, history.Count - position - 1)
-            history.Add(address.AbsoluteUri)
+            history.Add(page)
             position = history.Count - 1
-            Open(address.AbsoluteUri)
+            Open(page)
         End Sub
 
         Public Function Back() As Boolean Implements INavigation.Back

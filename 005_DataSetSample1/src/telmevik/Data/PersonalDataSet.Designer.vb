@@ -50,6 +50,9 @@ Public Class PersonalDataSet
             If (Not (ds.Tables("Personal")) Is Nothing) Then
                 MyBase.Tables.Add(New PersonalDataTable(ds.Tables("Personal")))
             End If
+            If (Not (ds.Tables("Address")) Is Nothing) Then
+                MyBase.Tables.Add(New AddressDataTable(ds.Tables("Address")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -152,6 +155,9 @@ Public Class PersonalDataSet
             ds.ReadXml(reader)
             If (Not (ds.Tables("Personal")) Is Nothing) Then
                 MyBase.Tables.Add(New PersonalDataTable(ds.Tables("Personal")))
+            End If
+            If (Not (ds.Tables("Address")) Is Nothing) Then
+                MyBase.Tables.Add(New AddressDataTable(ds.Tables("Address")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -286,6 +292,26 @@ Public Class PersonalDataSet
             Me.Columns.Add("Tel", GetType(String))
             Me.Columns.Add("Mail", GetType(String))
             Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
         End Sub
     End Class
 
