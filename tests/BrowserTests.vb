@@ -68,10 +68,7 @@ Public Class MenuStripSampleTests
         Ui.Run(Sub()
                    Using form As New MenuStripSample.Form1
                        form.Show()
-                       Dim failed = False
-                       AddHandler form.WebBrowser1.DocumentCompleted, Sub() failed = True
-                       Ui.Answering(Sub() form.ページの表示OToolStripMenuItem.PerformClick(), "not a url")
-                       WaitFor(Function() failed)
+                       Loading(form.WebBrowser1, "about:blank", Sub() Ui.Answering(Sub() form.ページの表示OToolStripMenuItem.PerformClick(), "not a url"))
                        Assert.Equal("", form.WebBrowser1.DocumentTitle)
                        Loading(form.WebBrowser1, pages.Root & "a", Sub() Ui.Answering(Sub() form.ページの表示OToolStripMenuItem.PerformClick(), pages.Root & "a"))
                        Assert.Equal("Page a", form.WebBrowser1.DocumentTitle)
