@@ -35,7 +35,7 @@ Public Class MessageQueueTests
             Sub()
                 If Not MessageQueue.Exists(SendPath) Then MessageQueue.Create(SendPath)
                 Dim queue As New MessageQueue With {.Path = SendPath, .Formatter = New XmlMessageFormatter(New Type() {GetType(MessageQueueSend.Twitter)})}
-                received = CType(queue.Receive().Body, MessageQueueSend.Twitter)
+                received = CType(queue.Receive(TimeSpan.FromSeconds(10)).Body, MessageQueueSend.Twitter)
                 If Not MessageQueue.Exists(ResponsePath) Then MessageQueue.Create(ResponsePath)
                 Dim reply As New MessageQueue With {.Path = ResponsePath}
                 reply.Send("12:34に受け取りました。")
@@ -58,6 +58,19 @@ Public Class MessageQueueTests
     End Sub
 
     <Fact>
+    Public Sub SendWithNoReplyShowsTheTimeoutAndLeavesTheFormFree()
+        Ui.Run(Sub()
+                   Using form As New Sender
+                       form.Show()
+                       form.TextBox2.Text = "hello"
+                       Dim shown = Ui.Answering(Sub() form.Button1.PerformClick(), "OK")
+                       Assert.Equal("Timeout for the requested operation has expired.", shown.Single().Text)
+                       Assert.Equal("", form.TextBox2.Text)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StartShowsEachMessageAndAnswersIt()
         Ui.Run(Sub()
                    Using form As New Receiver
@@ -77,8 +90,8 @@ Public Class MessageQueueTests
                        Dim times = lines.Where(Function(line) line.StartsWith("受信日時：")).Select(Function(line) line.Substring(5)).ToArray()
                        Assert.Equal(2, times.Length)
                        Dim replies As New MessageQueue With {.Path = ResponsePath, .Formatter = New XmlMessageFormatter(New Type() {GetType(String)})}
-                       Assert.Equal(times(0) & "に受け取りました。", replies.Receive().Body)
-                       Assert.Equal(times(1) & "に受け取りました。", replies.Receive().Body)
+                       Assert.Equal(times(0) & "に受け取りました。", replies.Receive(TimeSpan.FromSeconds(10)).Body)
+                       Assert.Equal(times(1) & "に受け取りました。", replies.Receive(TimeSpan.FromSeconds(10)).Body)
                    End Using
                End Sub)
     End Sub

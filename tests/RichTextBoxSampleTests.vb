@@ -40,11 +40,12 @@ Public Class RichTextBoxSampleTests
     End Sub
 
     <Fact>
-    Public Sub OpenWithNoSavedFileThrowsFromTheClick()
+    Public Sub OpenWithNoSavedFileShowsTheError()
         WithoutSampleFile(Sub()
                               Using form As New Form1
                                   form.Show()
-                                  Assert.ThrowsAny(Of IOException)(Sub() form.開くOToolStripMenuItem.PerformClick())
+                                  Dim shown = Ui.Answering(Sub() form.開くOToolStripMenuItem.PerformClick(), "OK")
+                                  Assert.Contains("RichTextSample.rtf", shown.Single().Text)
                               End Using
                           End Sub)
     End Sub

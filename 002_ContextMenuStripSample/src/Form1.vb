@@ -34,8 +34,9 @@ Public Class Form1
          .BackColor = Color.AliceBlue
          .Size = New Size(30, 25)
          .TextBoxTextAlign = HorizontalAlignment.Right
-         ' Shows the current point size of the selection, e.g. 9 for 9pt text.
-         .Text = RichTextBox1.SelectionFont.Size
+         ' Shows the current point size of the selection, e.g. 9 for 9pt text; empty when the
+         ' selection mixes fonts (SelectionFont is Nothing then).
+         If RichTextBox1.SelectionFont IsNot Nothing Then .Text = RichTextBox1.SelectionFont.Size
       End With
       'サイズテキストボックスイベントハンドラを設定
       AddHandler SizeBox.KeyDown, AddressOf SizeBox_KeyDown
@@ -102,7 +103,7 @@ Public Class Form1
                'サイズ数値をRichTextBoxコントロールに設定し,
                'メニューを閉じる
                .SelectionFont = New Font( _
-                     .SelectionFont.Name, size)
+                     If(.SelectionFont, .Font).Name, size)
                .ContextMenuStrip.Close()
             End With
          End If

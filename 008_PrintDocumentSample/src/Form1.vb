@@ -100,8 +100,9 @@ Public Class Form1
         '行数を返す。
         '印刷可能領域の高さ--->Rectangleを指定する時は余白をPageSetupDialog1.MinMarginsで制限しておくことが必要
 
+        Dim printFont As New Font("ＭＳ ゴシック", 10)
         e.Graphics.MeasureString(strPrint, _
-                                 New Font("ＭＳ ゴシック", 10), _
+                                 printFont, _
                                  e.MarginBounds.Size, _
                                  StringFormat.GenericTypographic, _
                                  charsFitted, linesFilled)
@@ -109,10 +110,11 @@ Public Class Form1
         ' Only the characters MeasureString reported as fitting are drawn; the rest moves on to
         ' the next page.
         e.Graphics.DrawString(strPrint.Substring(0, charsFitted), _
-                              New Font("ＭＳ ゴシック", 10), _
+                              printFont, _
                               Brushes.Black, _
                               e.MarginBounds, _
                               StringFormat.GenericTypographic)
+        printFont.Dispose()
 
         '印刷した文字列を削除
         strPrint = strPrint.Substring(charsFitted)

@@ -36,13 +36,14 @@ Public Class Form1
             Select Case ServiceController1.Status
                 Case ServiceProcess.ServiceControllerStatus.Running
                     ServiceController1.Stop()
-                    ' Blocks the UI thread until the service reports Stopped, with no timeout.
-                    ServiceController1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Stopped)
+                    ' Blocks the UI thread until the service reports Stopped, at most 30 seconds.
+                    ServiceController1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(30))
                     MessageBox.Show("サービスを停止しました。", "開始または停止")
                 Case ServiceProcess.ServiceControllerStatus.Stopped
                     ServiceController1.Start()
-                    ' Blocks the UI thread until the service reports Running, with no timeout.
-                    ServiceController1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running)
+                    ' Blocks the UI thread until the service reports Running, at most 30 seconds: a
+                    ' service that fails to start ends in the Catch.
+                    ServiceController1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running, TimeSpan.FromSeconds(30))
                     MessageBox.Show("サービスを開始しました。", "開始または停止")
                 ' Pending or paused states are only reported; nothing is started or stopped.
                 Case Else

@@ -44,14 +44,15 @@ Public Class Form1
             If Not MessageQueue.Exists(ResponsePath) Then    '応答先キューが存在するか確認
                 MessageQueue.Create(ResponsePath)            '応答元キュー設定
             End If
-            ' Receive below has no timeout, so the form stays blocked until a reply arrives.
+            ' Receive below waits at most 10 seconds for the reply; past that it throws and the
+            ' Catch shows it.
             Me.MessageQueue2.Path = ResponsePath
             ' Replies must carry a String body. Any other body makes the Body read below throw,
             ' and the Catch shows that as a message.
             Me.MessageQueue2.Formatter = New XmlMessageFormatter(New Type() {GetType(String)})
 
             '応答を受信する
-            Dim receiptMsg As Message = Me.MessageQueue2.Receive()
+            Dim receiptMsg As Message = Me.MessageQueue2.Receive(TimeSpan.FromSeconds(10))
             Me.Label3.Text = "応答：" + CStr(receiptMsg.Body).ToString()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -49,9 +49,12 @@ Public Class Form1
     Private Sub MessageQueue1_ReceiveCompleted(ByVal sender As Object, ByVal e As System.Messaging.ReceiveCompletedEventArgs) Handles MessageQueue1.ReceiveCompleted
         Try
             ' Runs on the UI thread because SynchronizingObject is the form. Listening goes on
-            ' only if this handler reaches the BeginReceive at its end; an exception before that
-            ' ends the chain.
+            ' through the BeginReceive right after a message is taken, so a message that cannot be
+            ' read or answered does not end it; a failed receive (queue closed) does.
             Dim receiveMsg As Message = Me.MessageQueue1.EndReceive(e.AsyncResult)
+
+            ' メッセージを受信する
+            Me.MessageQueue1.BeginReceive()
             Dim receiveTwitter As Twitter = CType(receiveMsg.Body, Twitter)
             ' Formatted with the current culture and reused in the reply text.
             Dim receiveTime As String = receiveMsg.ArrivedTime.ToString()
@@ -71,9 +74,6 @@ Public Class Form1
             ' XMLシリアル化するとUnicodeがエスケープされてしまうため、文字列として返信する
             MessageQueue2.Path = ResponsePath
             MessageQueue2.Send(receiveTime + "に受け取りました。")
-
-            ' メッセージを受信する
-            Me.MessageQueue1.BeginReceive()
 
         Catch ex As Exception
             ' Buttonが押下されてキュークローズ後の場合を排除する

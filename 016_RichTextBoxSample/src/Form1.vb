@@ -8,9 +8,12 @@ Public Class Form1
         Dim ファイル名 As String
         ファイル名 = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         ファイル名 += "\RichTextSample.rtf"
-        ' Nothing catches errors here, so a missing or non-RTF file raises an exception from the
-        ' click.
-        RichTextBox1.LoadFile(ファイル名)
+        ' A missing or non-RTF file is reported in a message.
+        Try
+            RichTextBox1.LoadFile(ファイル名)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     'ファイルの保存  ※保存ダイアログを作ると手間なので事前に作って事前に作って置いた場所にファイルを作成して保存？

@@ -56,11 +56,13 @@ Namespace System.Messaging
             File.Move(name & ".tmp", name & ".msg")
         End Sub
 
-        ''' <summary>Takes the oldest message off the queue, waiting until there is one.</summary>
-        Public Function Receive() As Message
+        ''' <summary>Takes the oldest message off the queue, waiting at most timeout for one.</summary>
+        Public Function Receive(timeout As TimeSpan) As Message
+            Dim waited = Stopwatch.StartNew()
             Do
                 Dim message = Take()
                 If message IsNot Nothing Then Return message
+                If waited.Elapsed >= timeout Then Throw New TimeoutException("Timeout for the requested operation has expired.")
                 Thread.Sleep(100)
             Loop
         End Function

@@ -71,10 +71,12 @@ Namespace System.ServiceProcess
             Write(ServiceControllerStatus.Stopped)
         End Sub
 
-        ''' <summary>Waits, with no time limit, until the data file shows the status.</summary>
-        Public Sub WaitForStatus(desiredStatus As ServiceControllerStatus)
+        ''' <summary>Waits until the data file shows the status; throws when timeout has passed first.</summary>
+        Public Sub WaitForStatus(desiredStatus As ServiceControllerStatus, timeout As TimeSpan)
+            Dim waited = Stopwatch.StartNew()
             Refresh()
             Do Until Status = desiredStatus
+                If waited.Elapsed >= timeout Then Throw New TimeoutException("Time out has expired and the operation has not been completed.")
                 Thread.Sleep(250)
                 Refresh()
             Loop
