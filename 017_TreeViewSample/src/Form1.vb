@@ -139,14 +139,14 @@ Public Class Form1
     ''' <remarks></remarks>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        ' Only top-level nodes are walked here; ShowNodePass reaches every level below them.
+        ' Only top-level nodes are walked here; ShowNodePath reaches every level below them.
         Dim n As Windows.Forms.TreeNode
 
         '全ノードについて
         For Each n In Me.TreeView1.Nodes
 
             '下位ノードを含めパスを表示していく
-            ShowNodePass(n)
+            ShowNodePath(n)
         Next
     End Sub
 
@@ -155,7 +155,7 @@ Public Class Form1
     ''' </summary>
     ''' <param name="n"></param>
     ''' <remarks></remarks>
-    Private Sub ShowNodePass(ByVal n As Windows.Forms.TreeNode)
+    Private Sub ShowNodePath(ByVal n As Windows.Forms.TreeNode)
         ' Parents are shown before their children, one message box per node, so a tree of 5 nodes
         ' needs 5 clicks. Recursion goes as deep as the tree.
         System.Windows.Forms.MessageBox.Show(n.FullPath, "確認")
@@ -166,7 +166,7 @@ Public Class Form1
         '全ノードについて
         For Each nn In n.Nodes
             'パスを表示
-            ShowNodePass(nn)
+            ShowNodePath(nn)
         Next
     End Sub
 #End Region
