@@ -53,7 +53,7 @@ Public Class Form1
 
             '応答を受信する
             Dim receiptMsg As Message = Me.MessageQueue2.Receive(TimeSpan.FromSeconds(10))
-            Me.Label3.Text = "応答：" + CStr(receiptMsg.Body).ToString()
+            Me.Label3.Text = "応答：" + CStr(receiptMsg.Body)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
